@@ -1,0 +1,4 @@
+Partial Class frmChFroide
+    Inherits System.Windows.Forms.Form
+
+End Class
