@@ -31,6 +31,12 @@ Public Class ClsAffaire
     Public Property FileNoteCalcul As String
     Public Property FichierAide As Integer
 
+    'Valeurs de Editeur: éditeur interne ou Word.
+    Public Enum EnumEditeur
+        Editeur_To_Rtf = 1
+        Word_Microsoft = 2
+    End Enum
+
 
     ''' <summary>
     ''' The three service levels are fractions of the losses, printed as percentages, so 0.2 is

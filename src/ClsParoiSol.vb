@@ -7,14 +7,17 @@ Public Class ClsParoiSol
     Private x_Dallage As Boolean = False
 
     ''' <summary>
-    ''' This property is read-only. Aire, Uth and θext, and their checks, come unchanged from
+    ''' Aire, Uth and θext, and their checks, come unchanged from
     ''' ClsParoi.
     ''' </summary>
-    Public ReadOnly Property Dallage() As Boolean
+    Public Property Dallage() As Boolean
         Get
             'Indique si une isolation des parois existe
             Return x_Dallage
         End Get
+        Set(ByVal value As Boolean)
+            x_Dallage = value
+        End Set
     End Property
 
 End Class

@@ -1,0 +1,50 @@
+Namespace Global.Editeur
+
+    <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+    Partial Class frmEdit
+        Inherits System.Windows.Forms.Form
+
+        'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+        <System.Diagnostics.DebuggerNonUserCode()> _
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            Try
+                If disposing AndAlso components IsNot Nothing Then
+                    components.Dispose()
+                End If
+            Finally
+                MyBase.Dispose(disposing)
+            End Try
+        End Sub
+
+        'Requise par le Concepteur Windows Form
+        Private components As System.ComponentModel.IContainer
+
+        <System.Diagnostics.DebuggerStepThrough()> _
+        Private Sub InitializeComponent()
+            Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
+            Me.SuspendLayout()
+            '
+            'RichTextBox1
+            '
+            Me.RichTextBox1.Dock = System.Windows.Forms.DockStyle.Fill
+            Me.RichTextBox1.Location = New System.Drawing.Point(0, 0)
+            Me.RichTextBox1.Name = "RichTextBox1"
+            Me.RichTextBox1.Size = New System.Drawing.Size(784, 561)
+            Me.RichTextBox1.TabIndex = 0
+            '
+            'frmEdit
+            '
+            Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+            Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+            Me.ClientSize = New System.Drawing.Size(784, 561)
+            Me.Controls.Add(Me.RichTextBox1)
+            Me.Name = "frmEdit"
+            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+            Me.Text = "Note de calcul"
+            Me.ResumeLayout(False)
+
+        End Sub
+        Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    End Class
+
+End Namespace
