@@ -119,9 +119,9 @@ Module Calcul_Frigorifique
                     rtf.NewLine() ' starts a new paragraph 
                     Select Case .EclRatio
                         Case Is > 0.1
-                            Dpeclairage = .EclRatio * Sol.Aire * .GCheure * 3600.0 / 1000
+                            Dpeclairage = .EclRatio * Sol.Aire * .EclTemps * 3600.0 / 1000
                         Case Else
-                            Dpeclairage = .Eclnb * .EclPu * .PersoTU * 3600.0 / 1000
+                            Dpeclairage = .Eclnb * .EclPu * .EclTemps * 3600.0 / 1000
                     End Select
                     rtf.WriteString("- Eclairage: " & (Dpeclairage).ToString("#,##0.0") & " KJ")
                     rtf.NewLine() ' starts a new paragraph 
@@ -307,7 +307,7 @@ Module Calcul_Frigorifique
                     rtf.WriteString("Mode de calcul basé sur la notion de service: ")
                     Select Case .Service
                         Case 1
-                            DpConsore = Aff.Service_Faible * DptotCalcul
+                            DpConsore = Aff.Service_Faible * Dptotparoi
                             rtf.WriteString("Service faible (= " & (Aff.Service_Faible * 100).ToString("#") & "%) soit " & (DpConsore).ToString("#,##0.0") & " KJ sur 24h.")
                             rtf.NewLine() ' starts a new paragraph 
                         ' A Service value outside 0 to 3 leaves DpConsore at 0, so nothing is

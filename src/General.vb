@@ -314,11 +314,10 @@ Module General
                 .i_data = Chaine_Nom(2)
                 .Editeur = Chaine_Nom(3)
 
-                'Reads the lines 8 & 9 and skips them.
-                StrLine = Line_In.ReadLine
+                'Reads line 8 and skips it.
                 StrLine = Line_In.ReadLine
 
-                'Reads line 10.
+                'Reads line 9.
                 StrLine = Line_In.ReadLine
                 Call LectureGen(StrLine, Chaine_Nom)
                 ' The strings are converted implicitly with the current culture. LectureGen has
@@ -327,14 +326,14 @@ Module General
                 .Service_Courant = Chaine_Nom(2)
                 .Service_Fort = Chaine_Nom(3)
 
-                'Reads line 11.
+                'Reads line 10.
                 StrLine = Line_In.ReadLine
                 Call LectureGen(StrLine, Chaine_Nom)
                 .Freq_Faible = Chaine_Nom(1)
                 .Freq_normal = Chaine_Nom(2)
                 .Freq_Fort = Chaine_Nom(3)
 
-                'Reads line 12.
+                'Reads line 11.
                 StrLine = Line_In.ReadLine
                 Call LectureGen(StrLine, Chaine_Nom)
                 .he_hautV = Chaine_Nom(1)
@@ -344,7 +343,7 @@ Module General
                 .he_basV = Chaine_Nom(5)
                 .he_bas = Chaine_Nom(6)
 
-                'Reads line 13.
+                'Reads line 12.
                 StrLine = Line_In.ReadLine
                 Call LectureGen(StrLine, Chaine_Nom)
                 .hi_haut = Chaine_Nom(1)

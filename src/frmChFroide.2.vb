@@ -22,11 +22,11 @@ Partial Public Class frmChFroide
         ' The counter is 1-based and never goes below 1.
         If i < 1 Then i = 1
         LblProdNum.Text = i.ToString
-        AffichageMurs(i)
+        AffichageProduits(i)
 
         If CInt(LblProdNum.Text) = 1 Then BtnProdMoins.Visible = False
-        ' The plus button comes back while the counter is below the count typed in TxtTotalParois.
-        If CInt(LblProdNum.Text) < CInt(TxtTotalParois.Text) Then BtnProdPlus.Visible = True
+        ' The plus button comes back while the counter is below the count typed in TxtProdTotal.
+        If CInt(LblProdNum.Text) < CInt(TxtProdTotal.Text) Then BtnProdPlus.Visible = True
     End Sub
     ''' <summary>
     ''' Checks the product fields and stores them at 1-based position i. A position past the end of
@@ -400,10 +400,10 @@ Partial Public Class frmChFroide
     End Sub
 
     ''' <summary>
-    ''' Splits a full path at its last backslash. Toto keeps only the file name and Racine the
-    ''' directory, with its trailing backslash. For "C:\a\b.txt" the length is 10 and the backslash
-    ''' is at 5, so toto is "b.txt" and Racine is "C:\a\". With no backslash, pos is 0, toto stays
-    ''' whole and Racine is empty.
+    ''' Splits a full path at its last directory separator (a backslash on Windows, a slash under
+    ''' Mono). Toto keeps only the file name and Racine the directory, with its trailing separator.
+    ''' For "C:\a\b.txt" the length is 10 and the backslash is at 5, so toto is "b.txt" and Racine
+    ''' is "C:\a\". With no separator, pos is 0, toto stays whole and Racine is empty.
     ''' </summary>
     Private Sub Lecture_chaine(ByRef toto As String, ByRef Racine As String)
         Dim tmp As String = String.Empty
@@ -414,7 +414,7 @@ Partial Public Class frmChFroide
             'Récupération du nom de fichier et de son répertoire
             i = Len(toto)
             j = i
-            Dim pos As Integer = InStrRev(toto, "\")
+            Dim pos As Integer = InStrRev(toto, IO.Path.DirectorySeparatorChar)
             i = i - pos
             tmp = toto
             j = j - i
