@@ -7,7 +7,6 @@ Namespace Global.Editeur
 
         Public Sub Affichage_frmEdit(ByVal fichier As String)
             RichTextBox1.LoadFile(fichier, RichTextBoxStreamType.RichText)
-            Me.Text = "Note de calcul - " & IO.Path.GetFileName(fichier)
             Me.Show()
         End Sub
 
