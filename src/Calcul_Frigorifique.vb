@@ -154,9 +154,8 @@ Module Calcul_Frigorifique
         rtf.NewLine() ' starts a new paragraph 
 
         Dim Dptotdegivrage As Double = 0.0
-        ' Defrost and trace heating count only in a room below 0 °C. Of the four heaters, only
-        ' Dpdegivrageautre enters the total in the Bilan section; the other three are reported
-        ' only.
+        ' Defrost and trace heating count only in a room below 0 °C. The four heaters enter the
+        ' total in the Bilan section through Dptotdegivrage.
         If Chbre_Froid.θint < 0.0 Then
             Dpdegivrageautre = 0.0
             Dpdegivragepte = 0.0
@@ -176,6 +175,7 @@ Module Calcul_Frigorifique
                 rtf.WriteString("- Cordons chauffant des tuyauteries d'évacuation: " & (Dpdegivrageevaporateur).ToString("#,##0.0") & " KJ")
                 rtf.NewLine() ' starts a new paragraph 
             End With
+            Dptotdegivrage = Dpdegivrageautre + Dpdegivragepte + Dpdegivragegouttiere + Dpdegivrageevaporateur
         End If
 
         '------------------------------------------------------------------------------
@@ -235,6 +235,7 @@ Module Calcul_Frigorifique
                     rtf.NewLine() ' starts a new paragraph 
                     rtf.WriteString("- congélation: Sans Objet")
                     rtf.NewLine() ' starts a new paragraph 
+                    Dptotrefroidis = Dptotrefroidis + Dpavantcong
                 Else
                     rtf.WriteString("- avant congélation: Sans Objet")
                     rtf.NewLine() ' starts a new paragraph 
@@ -300,10 +301,10 @@ Module Calcul_Frigorifique
             ' other value, including 0, uses Service_Courant.
             Select Case .ModeCalculApport
                 Case 1 ' ==> Saisie
-                    DptotCalcul = Dptotparoi + Dpdegivrageautre + (Dpventilateur + Dppersonnel + Dpeclairage + Dpmachine + Dpouverturepte) + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
+                    DptotCalcul = Dptotparoi + Dptotdegivrage + (Dpventilateur + Dppersonnel + Dpeclairage + Dpmachine + Dpouverturepte) + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
                 Case 2 ' ==> Service
                     'Calcul des apports thermiques par les produits
-                    DptotCalcul = Dptotparoi + Dpdegivrageautre + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
+                    DptotCalcul = Dptotparoi + Dptotdegivrage + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
                     rtf.WriteString("Mode de calcul basé sur la notion de service: ")
                     Select Case .Service
                         Case 1
@@ -324,7 +325,7 @@ Module Calcul_Frigorifique
                     DptotCalcul = DptotCalcul + DpConsore
 
                 Case Else 'Valeur par defaut si ModeCalculApport 0 c.à.d. n'a pas été défini, on prend la valeur par défaut
-                    DptotCalcul = Dptotparoi + Dpdegivrageautre + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
+                    DptotCalcul = Dptotparoi + Dptotdegivrage + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
 
                     rtf.WriteString("Mode de calcul basé sur la notion de service: ")
                     DpConsore = Aff.Service_Courant * Dptotparoi

@@ -39,19 +39,22 @@ Public Class CalculTests
     End Sub
 
     <Fact>
-    Public Sub Chambre_negative_produit_congele_et_degivrage()
+    Public Sub Chambre_negative_produits_et_degivrage()
         ChambrePositive()
         With Chbre_Froid
             .θint = -18 : .GCheure = 18
             .RdegivragePt = 1000 : .RdegivrageH = 2
             .CordonChauffantPortePt = 100 : .CordonChauffantPorteH = 24
+            .RubChaufClapetPt = 50 : .RubChaufClapetH = 24
+            .CordonChauffanttuyauPt = 20 : .CordonChauffanttuyauH = 10
         End With
         Murs = New List(Of ClsParoi) From {Paroi(10, 0.25, 20)}
         Plafond = New ClsParoi
         Sol = New ClsParoiSol
         Matiere = New List(Of ClsProduit) From {
             New ClsProduit With {.Nom = "Viande", .θp = 5, .θpc = -1, .Cpav = 3.2, .Cpap = 1.7, .lc = 250, .mpcal = 100},
-            New ClsProduit With {.Nom = "Glace", .θp = -20, .θpc = -1, .Cpav = 3.2, .Cpap = 2, .lc = 300, .mpcal = 10}}
+            New ClsProduit With {.Nom = "Glace", .θp = -20, .θpc = -1, .Cpav = 3.2, .Cpap = 2, .lc = 300, .mpcal = 10},
+            New ClsProduit With {.Nom = "Saumure", .θp = 10, .θpc = -20, .Cpav = 2, .Cpap = 1, .lc = 100, .mpcal = 50}}
         Dim t As String = Texte(Note())
         Assert.Contains("- Résistances de dégivrage: " & KJ(7200), t)
         Assert.Contains("- Cordon chauffant de porte: " & KJ(8640), t)
@@ -60,10 +63,12 @@ Public Class CalculTests
         Assert.Contains("- après congélation: " & KJ(2890), t)
         Assert.Contains("Total refroidissement: " & (29810.0).ToString("#,##0.0") & "KJ", t)
         Assert.Contains("Produit n°2 - Glace :\par" & vbCrLf & "- avant congélation: Sans Objet\par" & vbCrLf & "- congélation: Sans Objet\par" & vbCrLf & "- après congélation: " & KJ(340), t)
-        Assert.Contains("Pour l'ensemble des produits, refroidissement Total: " & KJ(30150), t)
-        ' Les déperditions, le dégivrage et les produits; le cordon de porte n'est que rapporté.
-        Assert.Contains("Total des déperditions et apports thermiques sur 24h: " & KJ(8208 + 7200 + 30150), t)
-        Assert.Contains("Puissance du groupe de condensation : 0,703 KW", t)
+        ' Refroidi sans congeler: compté dans son total, celui des produits et le bilan.
+        Assert.Contains("Produit n°3 - Saumure :\par" & vbCrLf & "- avant congélation: " & KJ(2800) & "\par" & vbCrLf & "- congélation: Sans Objet\par" & vbCrLf & "- après congélation: Sans Objet\par" & vbCrLf & "Total refroidissement: " & (2800.0).ToString("#,##0.0") & "KJ", t)
+        Assert.Contains("Pour l'ensemble des produits, refroidissement Total: " & KJ(32950), t)
+        ' Les déperditions, les quatre chauffages et les produits.
+        Assert.Contains("Total des déperditions et apports thermiques sur 24h: " & KJ(8208 + 7200 + 8640 + 4320 + 720 + 32950), t)
+        Assert.Contains("Puissance du groupe de condensation : 0,957 KW", t)
     End Sub
 
     <Fact>
