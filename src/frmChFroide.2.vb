@@ -134,22 +134,23 @@ Partial Public Class frmChFroide
                     lblProdDensite.Visible = True
                     TxtProdDensite.Visible = True
                     LblDensite.Visible = True
-                    LblDensite.Text = "(Kg/m3)"
-                    TxtProdDensite.Text = .dp.ToString("#0.0")
+                    LblDensite.Text = "(Kg/L)"
+                    TxtProdDensite.Text = .dp.ToString("#0.000")
             End Select
         End With
     End Sub
     ''' <summary>
-    ''' Clears only the text fields; the unit choice and the density visibility stay as they are.
+    ''' Clears the text fields, the ones that may be hidden back to their first values; the unit
+    ''' choice and the density visibility stay as they are.
     ''' </summary>
     Private Sub EffaceProduit()
         txtProdNom.Text = ""
         TxtTempProduitEntree.Text = ""
         TxtCpav.Text = ""
-        TxtCpap.Text = ""
-        Txtlc.Text = ""
-        TxtProdDensite.Text = ""
-        TxtProdTempCongel.Text = ""
+        TxtCpap.Text = "0"
+        Txtlc.Text = "0"
+        TxtProdDensite.Text = "0"
+        TxtProdTempCongel.Text = "-1"
         Txtmprod.Text = ""
     End Sub
     ''' <summary>

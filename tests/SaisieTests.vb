@@ -86,30 +86,38 @@ Public Class SaisieTests
     End Sub
 
     <Fact>
-    Public Sub Produits_pagines_depuis_la_liste_en_kg_et_en_litres()
+    Public Sub Produits_pagines_depuis_la_liste_ou_a_la_main_en_kg_et_en_litres()
         Using f As frmChFroide = Fenetre()
             f.TC1.SelectedIndex = 4
-            f.TxtProdTotal.Text = "2"
+            f.TxtProdTotal.Text = "3"
             f.LBoxProduit.SelectedIndex = 0
             f.TxtTempProduitEntree.Text = "20"
             f.Txtmprod.Text = "500"
             Clic(f.BtnProdPlus)
             Assert.Equal("2", f.LblProdNum.Text)
             Assert.Equal("", f.txtProdNom.Text)
+            ' Un produit saisi à la main, en kg dans une chambre positive.
+            f.txtProdNom.Text = "Pommes" : f.TxtTempProduitEntree.Text = "12" : f.TxtCpav.Text = "3,6" : f.Txtmprod.Text = "200"
+            Clic(f.BtnProdPlus)
+            Assert.Equal("3", f.LblProdNum.Text)
             f.LBoxProduit.SelectedIndex = 1
             f.CbProdUnite.SelectedIndex = 2
-            f.TxtProdDensite.Text = "0,9"
+            f.TxtProdDensite.Text = "0,95"
             f.Txtmprod.Text = "300"
+            Clic(f.BtnProdMoins)
+            Assert.Equal({"2", "Pommes", "200,0", "12,0"}, {f.LblProdNum.Text, f.txtProdNom.Text, f.Txtmprod.Text, f.TxtTempProduitEntree.Text})
             Clic(f.BtnProdMoins)
             Assert.Equal({"1", "Générique_Viandes", "500,0", "20,0"}, {f.LblProdNum.Text, f.txtProdNom.Text, f.Txtmprod.Text, f.TxtTempProduitEntree.Text})
             Assert.True(f.BtnProdPlus.Visible)
             Assert.False(f.BtnProdMoins.Visible)
             Clic(f.BtnProdPlus)
-            Assert.Equal({"2", "Générique_Liquides", "300,0"}, {f.LblProdNum.Text, f.txtProdNom.Text, f.Txtmprod.Text})
+            Clic(f.BtnProdPlus)
+            Assert.Equal({"3", "Générique_Liquides", "300,0", "0,950", "(Kg/L)"}, {f.LblProdNum.Text, f.txtProdNom.Text, f.Txtmprod.Text, f.TxtProdDensite.Text, f.LblDensite.Text})
+            Clic(f.BtnProdMoins)
             Assert.Empty(Murs)
-            Assert.Equal({"Générique_Viandes", "Générique_Liquides"}, Matiere.Select(Function(p) p.Nom))
-            Assert.Equal({500.0, 270.0}, Matiere.Select(Function(p) p.mpcal))
-            Assert.Equal(3.225, Matiere(0).Cpav)
+            Assert.Equal({"Générique_Viandes", "Pommes", "Générique_Liquides"}, Matiere.Select(Function(p) p.Nom))
+            Assert.Equal({500.0, 200.0, 285.0}, Matiere.Select(Function(p) p.mpcal))
+            Assert.Equal({3.225, 3.6}, Matiere.Take(2).Select(Function(p) p.Cpav))
         End Using
     End Sub
 
