@@ -349,17 +349,16 @@ Partial Public Class frmChFroide
     ''' affichage des données
     ''' </summary>
     Private Sub Affichage_Onglets()
-        Dim NumProd As Integer
-
         'Presentation
         With Chbre_Froid
             TxtRefence.Text = .Refence
-            TxtTemperature.Text = .θint.ToString("#0.0")
-            ' The sign label follows the sign of θint, matching the negation done when reading.
+            TxtTemperature.Text = Math.Abs(.θint).ToString("#0.0")
+            ' The room type follows the sign of θint, matching the negation done when reading; its
+            ' handler sets the sign label and the heater fields, filled further down.
             If .θint < 0 Then
-                LblSigne.Text = "-"
+                RbtnChNegative.Checked = True
             Else
-                LblSigne.Text = "+"
+                RbtnChPositive.Checked = True
             End If
             TxtHrBas.Text = .Hrbas.ToString("#0.0")
             TxtHrHaut.Text = .Hrhaut.ToString("#0.0")
@@ -403,6 +402,8 @@ Partial Public Class frmChFroide
             TxtTotalParois.Text = Chbre_Froid.MursNb.ToString("#")
             LblnbParois.Text = "1"
             AffichageMurs(1)
+            BtnMoins.Visible = False
+            BtnPlus.Visible = Chbre_Froid.MursNb > 1
         Else
             TxtLatAire.Text = ""
             TxtLatU.Text = ""
@@ -438,6 +439,7 @@ Partial Public Class frmChFroide
             'Machines
             TxtMachinePt.Text = .MachinePt.ToString("#0.0")
             TxtMachineTemps.Text = .MachineFonctionnement.ToString("#0.0")
+            If .Ouv_Porte >= 1 And .Ouv_Porte <= 3 Then LBoxFrequencePorte.SelectedIndex = .Ouv_Porte - 1
         End With
 
         'Renseignements complementaires
@@ -454,10 +456,13 @@ Partial Public Class frmChFroide
         End With
 
         'Produits
-        NumProd = CInt(LblProdNum.Text)
-        ' A product page is shown only if its number is within the stored list.
+        ' Page 1 of the stored list is shown, with its count and buttons set as for walls.
         If Matiere.Count > 0 Then
-            If NumProd <= Matiere.Count Then AffichageProduits(NumProd)
+            TxtProdTotal.Text = Matiere.Count.ToString
+            LblProdNum.Text = "1"
+            AffichageProduits(1)
+            BtnProdMoins.Visible = False
+            BtnProdPlus.Visible = Matiere.Count > 1
         End If
     End Sub
 
