@@ -439,7 +439,7 @@ Partial Public Class frmChFroide
                 .OverwritePrompt = True
                 .ValidateNames = True
                 .ShowHelp = True
-                If Not (Aff.msgData = String.Empty) Then .InitialDirectory = Aff.msgData Else .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+                .InitialDirectory = Aff.msgData
                 .Filter = "Fichiers textes (*.txt)|*.txt|Tous les fichiers (*.*)|*.*"
                 .FilterIndex = 1
                 .RestoreDirectory = True
