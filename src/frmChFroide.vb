@@ -439,7 +439,7 @@ Partial Public Class frmChFroide
             'Machines
             TxtMachinePt.Text = .MachinePt.ToString("#0.0")
             TxtMachineTemps.Text = .MachineFonctionnement.ToString("#0.0")
-            If .Ouv_Porte >= 1 And .Ouv_Porte <= 3 Then LBoxFrequencePorte.SelectedIndex = .Ouv_Porte - 1
+            LBoxFrequencePorte.SelectedIndex = .Ouv_Porte - 1
         End With
 
         'Renseignements complementaires

@@ -71,6 +71,14 @@ Public Class SauvegardeTests
             Assert.Equal(-18.0, Chbre_Froid.θint)
             Assert.Equal(3, Chbre_Froid.Ouv_Porte)
             Assert.Equal(2, Matiere.Count)
+
+            ' Le même projet enregistré sans fréquence revient sans fréquence.
+            Chbre_Froid.Ouv_Porte = 0 : SerializeData()
+            DeSerializeData(racine, True)
+            Appel(f, "Affichage_Onglets")
+            Assert.Equal(-1, f.LBoxFrequencePorte.SelectedIndex)
+            Appel(f, "Lecture_Onglets", True)
+            Assert.Equal(0, Chbre_Froid.Ouv_Porte)
         End Using
     End Sub
 
