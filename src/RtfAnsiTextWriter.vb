@@ -17,32 +17,20 @@ Namespace Global.To_Rtf
         Private ReadOnly x_writer As TextWriter
         Private ReadOnly x_font As Font
         Private ReadOnly x_corps As New StringBuilder
-        Private x_Bold As Boolean
-        Private x_Underline As Boolean
-        Private x_FontSize As Integer
 
         Public Sub New(ByVal writer As TextWriter, ByVal police As Font)
             x_writer = writer
             x_font = police
-            x_FontSize = CInt(police.SizeInPoints)
         End Sub
 
-        Public Property Bold() As Boolean
-            Get
-                Return x_Bold
-            End Get
+        Public WriteOnly Property Bold() As Boolean
             Set(ByVal value As Boolean)
-                x_Bold = value
                 x_corps.Append(If(value, "\b ", "\b0 "))
             End Set
         End Property
 
-        Public Property Underline() As Boolean
-            Get
-                Return x_Underline
-            End Get
+        Public WriteOnly Property Underline() As Boolean
             Set(ByVal value As Boolean)
-                x_Underline = value
                 x_corps.Append(If(value, "\ul ", "\ulnone "))
             End Set
         End Property
@@ -50,12 +38,8 @@ Namespace Global.To_Rtf
         ''' <summary>
         ''' Taille en points; le RTF la compte en demi-points.
         ''' </summary>
-        Public Property FontSize() As Integer
-            Get
-                Return x_FontSize
-            End Get
+        Public WriteOnly Property FontSize() As Integer
             Set(ByVal value As Integer)
-                x_FontSize = value
                 x_corps.Append("\fs" & (value * 2).ToString & " ")
             End Set
         End Property
