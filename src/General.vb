@@ -552,14 +552,13 @@ Module General
             ' Flush
             Fs.Flush()
         Catch ex As Exception
-            ' If the index cannot be written, this message is shown but the XML files below are
-            ' still written, using the names built before the failure and empty names for the
-            ' rest.
+            ' If the index cannot be written, this message is shown and no XML file is written.
             MessageBox.Show("Le fichier de sauvegarde ne peut être crée." & Environment.NewLine &
                             "SVP, verifiez que le nom du fichier est correct, et que vouz avez la permission de lire ou d'écrire dans le répertoire indiqué." & Environment.NewLine &
                             Environment.NewLine &
                             "Erreur: " & ex.Message, "Sauvegarde des données",
                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         Finally
             If Not Fs Is Nothing Then
                 Fs.Close()
@@ -676,6 +675,8 @@ Module General
                             Environment.NewLine &
                             "Erreur: " & ex.Message, "Lecture des données",
                             MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Verif = False
+            Exit Sub
         Finally
             If Not fichierLecture Is Nothing Then
                 fichierLecture.Close()
@@ -683,7 +684,7 @@ Module General
         End Try
         ' The Aff file is loaded last in both branches. In the Else branch each path is built from
         ' Aff.msgData, and loading Aff replaces that object. If the index file could not be read,
-        ' the names are still empty here and the loads run anyway.
+        ' Verif is False and nothing is loaded.
         If Racine & "\" <> Aff.msgData Then
             ' serialisation de chaque section
 

@@ -26,7 +26,7 @@ Partial Public Class frmChFroide
 
         If CInt(LblProdNum.Text) = 1 Then BtnProdMoins.Visible = False
         ' The plus button comes back while the counter is below the count typed in TxtProdTotal.
-        If CInt(LblProdNum.Text) < CInt(TxtProdTotal.Text) Then BtnProdPlus.Visible = True
+        If gestionderreur(TxtProdTotal, EP1) AndAlso CInt(LblProdNum.Text) < CInt(TxtProdTotal.Text) Then BtnProdPlus.Visible = True
     End Sub
     ''' <summary>
     ''' Checks the product fields and stores them at 1-based position i. A position past the end of
@@ -42,7 +42,8 @@ Partial Public Class frmChFroide
             If gestionderreur(TxtCpav, EP1) Then .Cpav = CDbl(TxtCpav.Text) Else Verif = False
             If gestionderreur(TxtCpap, EP1) Then .Cpap = CDbl(TxtCpap.Text) Else Verif = False
             If gestionderreur(Txtlc, EP1) Then .lc = CDbl(Txtlc.Text) Else Verif = False
-            If gestionderreur(TxtProdDensite, EP1) Then .dp = CDbl(TxtProdDensite.Text) Else Verif = False
+            ' The density is checked again below for volume units; in kg it is hidden and not needed.
+            If gestionderreur(TxtProdDensite, EP1) Then .dp = CDbl(TxtProdDensite.Text) Else If CbProdUnite.SelectedIndex > 0 Then Verif = False
             If gestionderreur(TxtProdTempCongel, EP1) Then .θpc = CDbl(TxtProdTempCongel.Text) Else Verif = False
             Select Case CbProdUnite.SelectedIndex
                 Case 0 'kg
@@ -270,9 +271,11 @@ Partial Public Class frmChFroide
                 End Try
             End If
         Catch ex As Exception
-            ' Any error outside the inner handlers ends loading here, and Initialisation is not
-            ' run.
-            Exit Sub
+            ' Any error outside the inner handlers is shown, the defaults are loaded and
+            ' Initialisation still runs.
+            MessageBox.Show("Erreur lors du chargement du logiciel:" & Environment.NewLine & _
+                            "Exception: " & ex.Message, "Module général", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Variables_generales()
         End Try
 
         'Initialisation des formulaires
@@ -354,9 +357,6 @@ Partial Public Class frmChFroide
     Private Sub BtnFichier_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFichier.Click
         'Lecture d'un fichier affaire d'extension ".txt"
         Dim ok_flg As Boolean = True
-        ' The general variables are reset before a project is opened, so values from the previous
-        ' project do not carry over.
-        Variables_generales()
 
         Try
             With OpenFileDialog1
@@ -377,6 +377,9 @@ Partial Public Class frmChFroide
                 .ReadOnlyChecked = False
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                     If Not (.FileName = "") Then
+                        ' The general variables are reset once a project is chosen, so values from
+                        ' the previous project do not carry over; a cancelled dialog keeps them.
+                        Variables_generales()
                         Aff.FileName = OpenFileDialog1.FileName
                         Dim ToutFichier As String = Aff.FileName
                         Dim Racine As String = String.Empty

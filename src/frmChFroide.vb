@@ -172,9 +172,11 @@ Partial Public Class frmChFroide
         'boucle qui lit chaque paroi du local
         LireOnglet_Numero = CInt(LblnbParois.Text)
         ' The wall page on screen is not yet in Murs, so it is stored before the count check
-        ' below.
-        LecturePv(LireOnglet_Numero, Verif)
-        If Not Verif Then
+        ' below, with its own flag so that an earlier bad field does not block or blame it.
+        Dim VerifPv As Boolean = True
+        LecturePv(LireOnglet_Numero, VerifPv)
+        If Not VerifPv Then
+            Verif = False
             MessageBox.Show("Erreur lors de la lecture des données pour la paroi verticale " + LireOnglet_Numero.ToString, "frmChFroide Sub LecturePv", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
@@ -597,8 +599,9 @@ Partial Public Class frmChFroide
         If Not Verif Then Exit Sub
 
         i = CInt(LblnbParois.Text) + 1
-        ' The page number cannot go beyond the total typed in TxtTotalParois.
-        If i > CInt(TxtTotalParois.Text) Then Exit Sub
+        ' The page number cannot go beyond the total typed in TxtTotalParois; an empty total is
+        ' flagged and the page stays.
+        If Not gestionderreur(TxtTotalParois, EP1) OrElse i > CInt(TxtTotalParois.Text) Then Exit Sub
         BtnMoins.Visible = True
         LblnbParois.Text = i.ToString
         ' The forward button is hidden on the last page.
@@ -627,7 +630,7 @@ Partial Public Class frmChFroide
         LblnbParois.Text = i.ToString
         AffichageMurs(i)
         If i = 1 Then BtnMoins.Visible = False
-        If i < CInt(TxtTotalParois.Text) Then BtnPlus.Visible = True
+        If gestionderreur(TxtTotalParois, EP1) AndAlso i < CInt(TxtTotalParois.Text) Then BtnPlus.Visible = True
     End Sub
     Private Sub BtnSupprimer_Click(sender As System.Object, e As System.EventArgs) Handles BtnSupprimer.Click
         Dim i As Integer
@@ -761,7 +764,7 @@ Partial Public Class frmChFroide
         If Not Verif Then Exit Sub
 
         i = CInt(LblProdNum.Text) + 1
-        If i > CInt(TxtProdTotal.Text) Then Exit Sub
+        If Not gestionderreur(TxtProdTotal, EP1) OrElse i > CInt(TxtProdTotal.Text) Then Exit Sub
         BtnProdMoins.Visible = True
         LblProdNum.Text = i.ToString
         ' The forward button is hidden on the last product.

@@ -70,6 +70,7 @@ Public Class frmConfig
                     MessageBox.Show("Erreur lors de la lecture du champ de texte concernant le répertoire des données.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Verif = False
                 ElseIf LblData.Text = IO.Directory.GetCurrentDirectory().ToString + "\Data" Then
+                    Aff.msgData = LblData.Text
                     Aff.i_data = 1
                 Else
                     Aff.msgData = LblData.Text
@@ -84,6 +85,7 @@ Public Class frmConfig
                     MessageBox.Show("Erreur lors de la lecture du champ de texte concernant le répertoire des données.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Verif = False
                 ElseIf LblResult.Text = IO.Directory.GetCurrentDirectory().ToString + "\Resultat" Then
+                    Aff.msgResult = LblResult.Text
                     Aff.i_result = 1
                 Else
                     Aff.msgResult = LblResult.Text
@@ -312,7 +314,7 @@ Public Class frmConfig
         ' Also fires when Affichage sets Checked, and only when the state actually changes.
         If RbtnResultDefaut.Checked Then
             BtnResultModif.Enabled = False
-            LblResult.Text = IO.Directory.GetCurrentDirectory().ToString
+            LblResult.Text = IO.Directory.GetCurrentDirectory().ToString + "\Resultat"
         End If
     End Sub
 
@@ -327,7 +329,7 @@ Public Class frmConfig
     Private Sub RbtnDatadefaut_CheckedChanged(sender As Object, e As EventArgs) Handles RbtnDatadefaut.CheckedChanged
         If RbtnDatadefaut.Checked Then
             BtnDataModif.Enabled = False
-            LblData.Text = IO.Directory.GetCurrentDirectory().ToString
+            LblData.Text = IO.Directory.GetCurrentDirectory().ToString + "\Data"
         End If
     End Sub
 

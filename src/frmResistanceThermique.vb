@@ -86,9 +86,10 @@ Public Class frmResistanceThermique
     End Sub
     Private Sub Lecture(ByRef i As Integer, ByRef Verif As Boolean)
 
-        ' Arrays hold nbCouche + 1 entries so layer n sits at index n and index 0 stays unused.
-        ' Preserve keeps layers already entered when the count grows.
-        ReDim Preserve ep(nbCouche), λ(nbCouche)
+        ' Arrays hold nbCouche + 1 entries so layer n sits at index n and index 0 stays unused,
+        ' and always the layer on screen, even when the total was lowered below it. Preserve
+        ' keeps layers already entered when the count grows.
+        ReDim Preserve ep(Math.Max(nbCouche, i)), λ(Math.Max(nbCouche, i))
         If gestionderreur(Txtep, EP1) = True Then
             ' Thickness is typed in millimetres and stored in metres: 120 mm becomes 0.12.
             ep(i) = CDbl(Txtep.Text) / 1000
@@ -120,7 +121,7 @@ Public Class frmResistanceThermique
 
         i = CInt(LblnbCouche.Text) + 1
 
-        nbCouche = CInt(txtTotal.Text)
+        If gestionderreur(txtTotal, EP1) Then nbCouche = CInt(txtTotal.Text) Else Exit Sub
 
         ' Past the last layer the counter does not move and only the Plus button is hidden.
         If i > nbCouche Then
@@ -131,9 +132,9 @@ Public Class frmResistanceThermique
             LblnbCouche.Text = i.ToString
             If CInt(LblnbCouche.Text) = nbCouche Then BtnPlus.Visible = False
 
-            ' Length above i means layer i was entered before, for example after stepping back, so
+            ' A λ stored at i means layer i was entered before, for example after stepping back, so
             ' its values are shown again. Otherwise the fields are cleared for a new layer.
-            If ep.Length > i AndAlso λ.Length > i Then
+            If ep.Length > i AndAlso λ.Length > i AndAlso λ(i) <> 0 Then
                 Affichage_donnees(i)
             Else
                 Txtep.Text = ""

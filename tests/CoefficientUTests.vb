@@ -25,8 +25,12 @@ Public Class CoefficientUTests
         Chambre_Froide.My.Forms.frmChFroide.Type_Calcul = 3
         Using f As New frmResistanceThermique
             f.Show()
-            f.txtTotal.Text = "2"
+            ' Sans total, la couche reste à l'écran et le total est signalé.
             f.Txtep.Text = "100" : f.TxtLambda.Text = "0,025"
+            Clic(f.BtnPlus)
+            Assert.Equal({"1", "100"}, {f.LblnbCouche.Text, f.Txtep.Text})
+            Assert.Equal("le champ n'a pas été renseigné!!", f.EP1.GetError(f.txtTotal))
+            f.txtTotal.Text = "2"
             Clic(f.BtnPlus)
             Assert.Equal({"2", "", ""}, {f.LblnbCouche.Text, f.Txtep.Text, f.TxtLambda.Text})
             Assert.False(f.BtnPlus.Visible)
@@ -41,6 +45,16 @@ Public Class CoefficientUTests
             Clic(f.BtnUlat)
             Assert.Equal("Paroi verticale - Flux horizontal", f.lblParoi.Text)
             Assert.True(f.lblUventil.Visible)
+            Assert.Equal({"0,237", "0,233"}, {f.lblUventil.Text, f.lblUventilNon.Text})
+            ' Une troisième couche s'ouvre vide; un total ramené sous la couche affichée ne compte
+            ' que les couches du total.
+            f.txtTotal.Text = "3"
+            Clic(f.BtnPlus) : Clic(f.BtnPlus)
+            Assert.Equal({"3", "", ""}, {f.LblnbCouche.Text, f.Txtep.Text, f.TxtLambda.Text})
+            f.Txtep.Text = "50" : f.TxtLambda.Text = "0,04"
+            f.txtTotal.Text = "2"
+            Clic(f.BtnPlus)
+            Clic(f.BtnUlat)
             Assert.Equal({"0,237", "0,233"}, {f.lblUventil.Text, f.lblUventilNon.Text})
         End Using
     End Sub

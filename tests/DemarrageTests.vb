@@ -47,6 +47,9 @@ Public Class DemarrageTests
             f.TxtServiceFaible.Text = "12"
             f.txthiP.Text = "9"
             f.RbtnWord.Checked = True
+            ' Les dossiers par défaut, choisis puis quittés sans parcourir, restent ceux par défaut.
+            f.RbtnDatadefaut.Checked = True : f.RbtndataPerso.Checked = True
+            f.RbtnResultPerso.Checked = True : f.RbtnResultDefaut.Checked = True : f.RbtnResultPerso.Checked = True
             Clic(f.BtnSauvegarde)
         End Using
 
@@ -55,6 +58,8 @@ Public Class DemarrageTests
         Assert.Equal("durand", Aff.Redacteur)
         Assert.Equal(0.12, Aff.Service_Faible)
         Assert.Equal(9.0, Aff.hi)
+        Assert.Equal({Directory.GetCurrentDirectory() & "\Resultat", Directory.GetCurrentDirectory() & "\Data"}, {Aff.msgResult, Aff.msgData})
+        Assert.Equal({1, 1}, {Aff.i_result, Aff.i_data})
         Assert.Equal(ClsAffaire.EnumEditeur.Word_Microsoft, CType(Aff.Editeur, ClsAffaire.EnumEditeur))
         Chbre_Froid.ModeCalculApport = 2
         Chbre_Froid.Service = 1
