@@ -52,10 +52,12 @@ Public Class CoefficientUTests
             Clic(f.BtnPlus) : Clic(f.BtnPlus)
             Assert.Equal({"3", "", ""}, {f.LblnbCouche.Text, f.Txtep.Text, f.TxtLambda.Text})
             f.Txtep.Text = "50" : f.TxtLambda.Text = "0,04"
-            f.txtTotal.Text = "2"
+            Clic(f.BtnMoins)
+            Assert.True(f.BtnPlus.Visible)
+            f.txtTotal.Text = "1"
             Clic(f.BtnPlus)
             Clic(f.BtnUlat)
-            Assert.Equal({"0,237", "0,233"}, {f.lblUventil.Text, f.lblUventilNon.Text})
+            Assert.Equal({"2", "0,244", "0,239"}, {f.LblnbCouche.Text, f.lblUventil.Text, f.lblUventilNon.Text})
         End Using
     End Sub
 

@@ -83,14 +83,16 @@ Public Class SaisieTests
             Assert.Equal("1", f.LblnbParois.Text)
             Assert.Equal(0.35, Murs(0).Uth)
             ' Un total vide est signalé et la page reste, dans les deux sens.
-            f.TxtLatU.Text = "0,35"
+            f.TxtLatU.Text = "0,35" : f.TxtTotalParois.Text = ""
+            Clic(f.BtnPlus)
+            Assert.Equal("1", f.LblnbParois.Text)
+            Assert.Equal("le champ n'a pas été renseigné!!", f.EP1.GetError(f.TxtTotalParois))
+            f.TxtTotalParois.Text = "2"
             Clic(f.BtnPlus)
             f.TxtLatAire.Text = "5" : f.TxtLatU.Text = "0,5" : f.TxtLatTe.Text = "20"
             f.TxtTotalParois.Text = ""
             Clic(f.BtnMoins)
-            Clic(f.BtnPlus)
             Assert.Equal({"1", "15,00"}, {f.LblnbParois.Text, f.TxtLatAire.Text})
-            Assert.Equal("le champ n'a pas été renseigné!!", f.EP1.GetError(f.TxtTotalParois))
         End Using
     End Sub
 
@@ -127,14 +129,16 @@ Public Class SaisieTests
             Assert.Equal({"Générique_Viandes", "Pommes", "Générique_Liquides"}, Matiere.Select(Function(p) p.Nom))
             Assert.Equal({500.0, 200.0, 285.0}, Matiere.Select(Function(p) p.mpcal))
             Assert.Equal({3.225, 3.6}, Matiere.Take(2).Select(Function(p) p.Cpav))
-            ' En kg, la densité cachée et vide n'empêche pas d'enregistrer; un total vide est signalé.
+            ' Un total vide est signalé et la page reste; en kg, la densité cachée et vide
+            ' n'empêche pas d'enregistrer.
+            f.TxtProdTotal.Text = ""
+            Clic(f.BtnProdPlus)
+            Assert.Equal("2", f.LblProdNum.Text)
             f.TxtProdTotal.Text = "4"
             Clic(f.BtnProdPlus) : Clic(f.BtnProdPlus)
             f.CbProdUnite.SelectedIndex = 0
             f.txtProdNom.Text = "Poires" : f.TxtTempProduitEntree.Text = "10" : f.TxtCpav.Text = "3,6" : f.Txtmprod.Text = "50" : f.TxtProdDensite.Text = ""
             f.TxtProdTotal.Text = ""
-            Clic(f.BtnProdPlus)
-            Assert.Equal("4", f.LblProdNum.Text)
             Clic(f.BtnProdMoins)
             Assert.Equal({"3", "Générique_Liquides"}, {f.LblProdNum.Text, f.txtProdNom.Text})
             Assert.Equal(50.0, Matiere(3).mpcal)
