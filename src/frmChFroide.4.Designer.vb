@@ -1,4 +1,0 @@
-Partial Class frmChFroide
-    Inherits System.Windows.Forms.Form
-
-End Class
