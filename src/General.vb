@@ -43,14 +43,14 @@ Module General
     ''' are replaced by the digit on the same key and appended at the end of the text. positif True
     ''' forbids a minus sign, and entier True forbids a decimal separator.
     ''' </summary>
-    Sub Gestion_Keypress(ByRef ee As KeyPressEventArgs, ByVal text1 As TextBox, ByVal positif As Boolean, ByVal entier As Boolean)
+    Sub Gestion_Keypress(ByRef e As KeyPressEventArgs, ByVal Champ As TextBox, ByVal positif As Boolean, ByVal entier As Boolean)
         Dim keyAscii As Integer
 
-        keyAscii = Asc(ee.KeyChar)
+        keyAscii = Asc(e.KeyChar)
 
         ' If current selections is the whole data in textbox then clear textbox
-        If (text1.SelectionLength = text1.Text.Length) Then
-            text1.Clear()
+        If (Champ.SelectionLength = Champ.Text.Length) Then
+            Champ.Clear()
         End If
 
         ' A period becomes a comma, the only decimal separator checkAscii lets through. For
@@ -58,66 +58,66 @@ Module General
         If (keyAscii = 46) Then
             ' in english locale decimal point is a period
             If Not entier Then
-                text1.Text = text1.Text + ","
-                text1.SelectionStart = Len(text1.Text) + 1
+                Champ.Text = Champ.Text + ","
+                Champ.SelectionStart = Len(Champ.Text) + 1
             End If
-            ee.Handled = True
+            e.Handled = True
         ElseIf (keyAscii = 44 And entier) Then
-            ee.Handled = True
+            e.Handled = True
         ElseIf (keyAscii = Asc("&")) Then
             ' user typed '1' (or shifted key which results in '&'
             ' set the text and cursor position to the end
             ' of the text
-            text1.Text = text1.Text + "1"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "1"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("é")) Then
             ' user typed '2' (or shifted key which results in é
             ' set the text and cursor position to the end
             ' of the text
-            text1.Text = text1.Text + "2"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "2"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc(Chr(34))) Then
             ' user typed '3' (or shifted key which results in 'Chr(34)'
-            text1.Text = text1.Text + "3"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "3"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("'")) Then
             ' user typed '4' (or shifted key which results in "'")
-            text1.Text = text1.Text + "4"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "4"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("(")) Then
             ' user typed '5' (or shifted key which results in '('
-            text1.Text = text1.Text + "5"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "5"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (positif AndAlso keyAscii = Asc("-")) Then
             ' user typed '6' (or shifted key which results in '-'
-            text1.Text = text1.Text + "6"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "6"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("è")) Then
             ' user typed '7' (or shifted key which results in 'è'
-            text1.Text = text1.Text + "7"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "7"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("_")) Then
             ' user typed '8' (or shifted key which results in '_'
-            text1.Text = text1.Text + "8"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "8"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("ç")) Then
             ' user typed '9' (or shifted key which results in 'ç'
-            text1.Text = text1.Text + "9"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "9"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         ElseIf (keyAscii = Asc("à")) Then
             ' user typed '0' (or shifted key which results in 'à'
-            text1.Text = text1.Text + "0"
-            text1.SelectionStart = Len(text1.Text) + 1
-            ee.Handled = True
+            Champ.Text = Champ.Text + "0"
+            Champ.SelectionStart = Len(Champ.Text) + 1
+            e.Handled = True
         Else
             ' checkAscii returns 0 for a refused key. Any other value lets the key through
             ' unchanged.
@@ -125,7 +125,7 @@ Module General
 
             If (keyAscii = 0) Then
                 ' user has typed a wrong key so mark the event as handled
-                ee.Handled = True
+                e.Handled = True
             End If
         End If
     End Sub
@@ -136,8 +136,8 @@ Module General
     Sub Variables_generales()
 
         With Aff
-            .msgData = IO.Directory.GetCurrentDirectory.ToString + "\Data"              'répertoire des données
-            .msgResult = IO.Directory.GetCurrentDirectory.ToString + "\Resultat"        ' répertoire des résultats
+            .msgData = IO.Directory.GetCurrentDirectory + "\Data"              'répertoire des données
+            .msgResult = IO.Directory.GetCurrentDirectory + "\Resultat"        ' répertoire des résultats
             .Redacteur = "Bureau_Etudes"                                         ' redacteur
             .Chantier = "Chambre_Froide_1"                                  ' repertoire de l'affaire, et racine du fichier de sauvegarde de données
             .i_result = 1                                                   ' 1= enregistrer les résultats sous format texte; 0=ne pas enregistrer les résultats
@@ -239,20 +239,20 @@ Module General
     ''' the exception message. CDbl follows the current culture, so a comma decimal is needed where
     ''' the culture uses one.
     ''' </summary>
-    Function gestionderreur(ByVal e As TextBox, ByRef ep1 As ErrorProvider) As Boolean
+    Function gestionderreur(ByVal Champ As TextBox, ByRef ep1 As ErrorProvider) As Boolean
         Try
-            If e.Text = "" Then
-                ep1.SetError(e, "le champ n'a pas été renseigné!!")
+            If Champ.Text = "" Then
+                ep1.SetError(Champ, "le champ n'a pas été renseigné!!")
                 gestionderreur = False
-            ElseIf Not IsNumeric(CDbl(e.Text)) Then
-                ep1.SetError(e, "le champ n'est pas une valeur numérique !!")
+            ElseIf Not IsNumeric(CDbl(Champ.Text)) Then
+                ep1.SetError(Champ, "le champ n'est pas une valeur numérique !!")
                 gestionderreur = False
             Else
-                ep1.SetError(e, "")
+                ep1.SetError(Champ, "")
                 gestionderreur = True
             End If
         Catch ex As Exception
-            ep1.SetError(e, ex.Message)
+            ep1.SetError(Champ, ex.Message)
             gestionderreur = False
         End Try
     End Function
@@ -260,13 +260,13 @@ Module General
     ''' <summary>
     ''' Same replacements as Mise_en_Forme_date: '/', ' ' and ':' each become '_'.
     ''' </summary>
-    Function Mise_en_Forme(ByVal Toto As String) As String
-        Dim Titi As String
+    Function Mise_en_Forme(ByVal Texte As String) As String
+        Dim Resultat As String
 
-        Titi = Replace(Toto, "/", "_")
-        Toto = Replace(Titi, " ", "_")
-        Titi = Replace(Toto, ":", "_")
-        Mise_en_Forme = Titi
+        Resultat = Replace(Texte, "/", "_")
+        Texte = Replace(Resultat, " ", "_")
+        Resultat = Replace(Texte, ":", "_")
+        Mise_en_Forme = Resultat
 
     End Function
 
@@ -365,41 +365,41 @@ Module General
     End Sub
 
     ''' <summary>
-    ''' Splits toto on spaces into titi(1), titi(2) and so on. A run of spaces counts as one
+    ''' Splits Ligne on spaces into Mots(1), Mots(2) and so on. A run of spaces counts as one
     ''' separator because each remainder is trimmed. The first '.' in each token becomes ','.
-    ''' Example: "0.1  0.15 0.25" gives "0,1", "0,15" and "0,25". titi must have an index for every
+    ''' Example: "0.1  0.15 0.25" gives "0,1", "0,15" and "0,25". Mots must have an index for every
     ''' token.
     ''' </summary>
-    Private Sub LectureGen(ByVal toto As String, ByRef titi() As String)
+    Private Sub LectureGen(ByVal Ligne As String, ByRef Mots() As String)
         Dim ipos(15) As Integer
         Dim iLongueur As Integer
         Dim ij As Integer
         Dim itemp As Integer
         Dim tempo As String
 
-        toto = LCase(toto)
-        toto = Trim(toto)
-        titi(1) = Left(toto, 1)
-        iLongueur = Len(toto)
+        Ligne = LCase(Ligne)
+        Ligne = Trim(Ligne)
+        Mots(1) = Left(Ligne, 1)
+        iLongueur = Len(Ligne)
         ij = 0
         ipos(1) = 1
-        titi(1) = toto
+        Mots(1) = Ligne
         Do
             ij = ij + 1
-            itemp = InStr(1, titi(ij), " ")
+            itemp = InStr(1, Mots(ij), " ")
             ipos(ij) = itemp
-            tempo = titi(ij)
+            tempo = Mots(ij)
             If itemp Then
-                titi(ij) = Left(tempo, itemp - 1)
-                titi(ij + 1) = Right(tempo, iLongueur - itemp)
-                titi(ij + 1) = Trim(titi(ij + 1))
-                iLongueur = Len(titi(ij + 1))
+                Mots(ij) = Left(tempo, itemp - 1)
+                Mots(ij + 1) = Right(tempo, iLongueur - itemp)
+                Mots(ij + 1) = Trim(Mots(ij + 1))
+                iLongueur = Len(Mots(ij + 1))
             End If
         Loop Until ipos(ij) = 0
         For ij = 0 To ij
-            itemp = InStr(1, titi(ij), ".")
+            itemp = InStr(1, Mots(ij), ".")
             If itemp Then
-                Mid(titi(ij), itemp) = ","
+                Mid(Mots(ij), itemp) = ","
             End If
         Next ij
         ipos = Nothing
@@ -498,13 +498,13 @@ Module General
     ''' can be a file name and holds no space for Lecture_chaine to split on. Example: "dd/MM/yyyy
     ''' HH:mm:ss" becomes "dd_MM_yyyy_HH_mm_ss". Other separators, such as '.', are left unchanged.
     ''' </summary>
-    Private Function Mise_en_Forme_date(ByVal Toto As String) As String
-        Dim Titi As String
+    Private Function Mise_en_Forme_date(ByVal Texte As String) As String
+        Dim Resultat As String
 
-        Titi = Replace(Toto, "/", "_")
-        Toto = Replace(Titi, " ", "_")
-        Titi = Replace(Toto, ":", "_")
-        Mise_en_Forme_date = Titi
+        Resultat = Replace(Texte, "/", "_")
+        Texte = Replace(Resultat, " ", "_")
+        Resultat = Replace(Texte, ":", "_")
+        Mise_en_Forme_date = Resultat
 
     End Function
 
@@ -611,8 +611,8 @@ Module General
     End Sub
 
     Public Sub DeSerializeData(ByVal Racine As String, ByRef Verif As Boolean)
-        Dim toto As String
-        Dim titi(20) As String
+        Dim Ligne As String
+        Dim Mots(20) As String
         Dim Ch_Froid As String = String.Empty
         Dim Fichier_Murs As String = String.Empty
         Dim Fichier_Plafond As String = String.Empty
@@ -628,46 +628,46 @@ Module General
 
             'Lecture de la premiere ligne de description du fichier inutilisable
 
-            toto = fichierLecture.ReadLine()
+            Ligne = fichierLecture.ReadLine()
 
             'Lecture ligne 2= nom fichier de la chambre froide
 
-            toto = fichierLecture.ReadLine()
+            Ligne = fichierLecture.ReadLine()
             ' Lecture_chaine lowercases the name and keeps only its first space-separated token. A
             ' '.' in the stored name would come back as ','. The lowercased name still matches on
             ' Windows, whose file names ignore case by default.
-            Lecture_chaine(toto, titi)
-            Ch_Froid = titi(1)
+            Lecture_chaine(Ligne, Mots)
+            Ch_Froid = Mots(1)
 
             'Lecture ligne 3= nom fichier des murs
 
-            toto = fichierLecture.ReadLine()
-            Lecture_chaine(toto, titi)
-            Fichier_Murs = titi(1)
+            Ligne = fichierLecture.ReadLine()
+            Lecture_chaine(Ligne, Mots)
+            Fichier_Murs = Mots(1)
 
             'Lecture ligne 4= nom fichier du plafond
 
-            toto = fichierLecture.ReadLine()
-            Lecture_chaine(toto, titi)
-            Fichier_Plafond = titi(1)
+            Ligne = fichierLecture.ReadLine()
+            Lecture_chaine(Ligne, Mots)
+            Fichier_Plafond = Mots(1)
 
             'Lecture ligne 5= nom fichier du sol
 
-            toto = fichierLecture.ReadLine()
-            Lecture_chaine(toto, titi)
-            Fichier_Sol = titi(1)
+            Ligne = fichierLecture.ReadLine()
+            Lecture_chaine(Ligne, Mots)
+            Fichier_Sol = Mots(1)
 
             'Lecture ligne 6= nom fichier de la matiere
 
-            toto = fichierLecture.ReadLine()
-            Lecture_chaine(toto, titi)
-            Fichier_Matiere = titi(1)
+            Ligne = fichierLecture.ReadLine()
+            Lecture_chaine(Ligne, Mots)
+            Fichier_Matiere = Mots(1)
 
             'Lecture ligne 7= nom fichier de l'affaire
 
-            toto = fichierLecture.ReadLine()
-            Lecture_chaine(toto, titi)
-            Fichier_Aff = titi(1)
+            Ligne = fichierLecture.ReadLine()
+            Lecture_chaine(Ligne, Mots)
+            Fichier_Aff = Mots(1)
 
         Catch ex As Exception
             MessageBox.Show("Le fichier de sauvegarde ne peut être lu." & Environment.NewLine &
@@ -765,43 +765,43 @@ Module General
     End Sub
 
     ' Array name indexed from 1  
-    Private Sub Lecture_chaine(ByVal toto As String, ByRef titi() As String)
+    Private Sub Lecture_chaine(ByVal Ligne As String, ByRef Mots() As String)
         Dim ipos(20) As Integer
         Dim iLongueur As Integer
         Dim ij As Integer
         Dim itemp As Integer
         Dim tempo As String
 
-        toto = LCase(toto)
-        toto = Trim(toto)
-        titi(1) = Left(toto, 1)
-        If titi(1) = "'" Then Exit Sub
-        itemp = InStr(1, toto, "'")
+        Ligne = LCase(Ligne)
+        Ligne = Trim(Ligne)
+        Mots(1) = Left(Ligne, 1)
+        If Mots(1) = "'" Then Exit Sub
+        itemp = InStr(1, Ligne, "'")
         If itemp Then
-            toto = Left(toto, itemp - 1)
-            toto = Trim(toto)
+            Ligne = Left(Ligne, itemp - 1)
+            Ligne = Trim(Ligne)
         End If
 
-        iLongueur = Len(toto)
+        iLongueur = Len(Ligne)
         ij = 0
         ipos(1) = 1
-        titi(1) = toto
+        Mots(1) = Ligne
         Do
             ij = ij + 1
-            itemp = InStr(1, titi(ij), " ")
+            itemp = InStr(1, Mots(ij), " ")
             ipos(ij) = itemp
-            tempo = titi(ij)
+            tempo = Mots(ij)
             If itemp Then
-                titi(ij) = Left(tempo, itemp - 1)
-                titi(ij + 1) = Right(tempo, iLongueur - itemp)
-                titi(ij + 1) = Trim(titi(ij + 1))
-                iLongueur = Len(titi(ij + 1))
+                Mots(ij) = Left(tempo, itemp - 1)
+                Mots(ij + 1) = Right(tempo, iLongueur - itemp)
+                Mots(ij + 1) = Trim(Mots(ij + 1))
+                iLongueur = Len(Mots(ij + 1))
             End If
         Loop Until ipos(ij) = 0
         For ij = 0 To ij
-            itemp = InStr(1, titi(ij), ".")
+            itemp = InStr(1, Mots(ij), ".")
             If itemp Then
-                Mid(titi(ij), itemp) = ","
+                Mid(Mots(ij), itemp) = ","
             End If
         Next ij
         ipos = Nothing

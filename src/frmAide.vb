@@ -75,7 +75,7 @@ Public Class frmAide
         End Select
         ' The path is built from the current working directory, not the executable's folder. The
         ' Aide folder must sit there for any page to be found.
-        Dim piAide As New IO.FileInfo(Directory.GetCurrentDirectory.ToString & "\Aide\" & NomFichierAideCorrespondant)
+        Dim piAide As New IO.FileInfo(Directory.GetCurrentDirectory & "\Aide\" & NomFichierAideCorrespondant)
         DisplayHTMLDoc(piAide.FullName)
     End Sub
 

@@ -223,19 +223,19 @@ Partial Public Class frmChFroide
         Try
             'Vérification présence des sous-repertoires "Data", "Resultat" et "Aide"
 
-            If Not My.Computer.FileSystem.DirectoryExists(Directory.GetCurrentDirectory.ToString & "\Data") Then My.Computer.FileSystem.CreateDirectory(Directory.GetCurrentDirectory.ToString & "\Data")
+            If Not My.Computer.FileSystem.DirectoryExists(Directory.GetCurrentDirectory & "\Data") Then My.Computer.FileSystem.CreateDirectory(Directory.GetCurrentDirectory & "\Data")
             ' These paths depend on the current directory, not on the directory of the executable.
-            If Not My.Computer.FileSystem.DirectoryExists(Directory.GetCurrentDirectory.ToString & "\Resultat") Then My.Computer.FileSystem.CreateDirectory(Directory.GetCurrentDirectory.ToString & "\Resultat")
+            If Not My.Computer.FileSystem.DirectoryExists(Directory.GetCurrentDirectory & "\Resultat") Then My.Computer.FileSystem.CreateDirectory(Directory.GetCurrentDirectory & "\Resultat")
             ' The help archive is unpacked only when the Aide directory does not exist yet.
-            If Not My.Computer.FileSystem.DirectoryExists(Directory.GetCurrentDirectory.ToString & "\Aide") Then
+            If Not My.Computer.FileSystem.DirectoryExists(Directory.GetCurrentDirectory & "\Aide") Then
                 Try
                     'Décompression rapide archive AIDE
-                    Dim sourcename As String = Directory.GetCurrentDirectory.ToString & "\Aide.zip"
+                    Dim sourcename As String = Directory.GetCurrentDirectory & "\Aide.zip"
                     Dim destName As String
                     'Création Sous-Répertoire Aide
-                    My.Computer.FileSystem.CreateDirectory(Directory.GetCurrentDirectory.ToString & "\Aide")
+                    My.Computer.FileSystem.CreateDirectory(Directory.GetCurrentDirectory & "\Aide")
                     'Décompression Archive aide vers SR Aide
-                    destName = Directory.GetCurrentDirectory.ToString & "\Aide"
+                    destName = Directory.GetCurrentDirectory & "\Aide"
                     ZipFile.ExtractToDirectory(sourcename, destName)
                 Catch ex As Exception
                     MessageBox.Show("Problème de décompression du fichier Aide.zip" & Environment.NewLine & _
@@ -243,7 +243,7 @@ Partial Public Class frmChFroide
                 End Try
             End If
 
-            Config_Filename = Directory.GetCurrentDirectory.ToString & "\cfg_CalculFrigo.ini"
+            Config_Filename = Directory.GetCurrentDirectory & "\cfg_CalculFrigo.ini"
 
             If Not File.Exists(Config_Filename) Then
                 'Chargement Config par défaut car pas de fichier de Config
@@ -405,27 +405,27 @@ Partial Public Class frmChFroide
 
     ''' <summary>
     ''' Splits a full path at its last directory separator (a backslash on Windows, a slash under
-    ''' Mono). Toto keeps only the file name and Racine the directory, with its trailing separator.
-    ''' For "C:\a\b.txt" the length is 10 and the backslash is at 5, so toto is "b.txt" and Racine
-    ''' is "C:\a\". With no separator, pos is 0, toto stays whole and Racine is empty.
+    ''' Mono). Fichier keeps only the file name and Racine the directory, with its trailing separator.
+    ''' For "C:\a\b.txt" the length is 10 and the backslash is at 5, so Fichier is "b.txt" and Racine
+    ''' is "C:\a\". With no separator, pos is 0, Fichier stays whole and Racine is empty.
     ''' </summary>
-    Private Sub Lecture_chaine(ByRef toto As String, ByRef Racine As String)
+    Private Sub Lecture_chaine(ByRef Fichier As String, ByRef Racine As String)
         Dim tmp As String = String.Empty
         Dim i, j As Integer
         Try
             'Suppression espaces 
-            toto = Trim(toto)
+            Fichier = Trim(Fichier)
             'Récupération du nom de fichier et de son répertoire
-            i = Len(toto)
+            i = Len(Fichier)
             j = i
-            Dim pos As Integer = InStrRev(toto, IO.Path.DirectorySeparatorChar)
+            Dim pos As Integer = InStrRev(Fichier, IO.Path.DirectorySeparatorChar)
             i = i - pos
-            tmp = toto
+            tmp = Fichier
             j = j - i
-            toto = Microsoft.VisualBasic.Right(toto, i)
+            Fichier = Microsoft.VisualBasic.Right(Fichier, i)
             Racine = Microsoft.VisualBasic.Left(tmp, j)
         Catch ex As Exception
-            MessageBox.Show("Erreur lors de la lecture du la chaine " & toto.ToString & Environment.NewLine & ex.Message & ex.StackTrace, _
+            MessageBox.Show("Erreur lors de la lecture du la chaine " & Fichier & Environment.NewLine & ex.Message & ex.StackTrace, _
                           "Module Lecture_Chaine", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         End Try
     End Sub

@@ -609,7 +609,7 @@ Partial Public Class frmChFroide
 
         ' A page with no stored wall yet is shown with empty fields, ready for input.
         If Murs.Count >= i Then
-            AffichageMurs(CInt(i))
+            AffichageMurs(i)
         Else
             TxtLatAire.Text = ""
             TxtLatU.Text = ""
@@ -771,7 +771,7 @@ Partial Public Class frmChFroide
         If i = CInt(TxtProdTotal.Text) Then BtnProdPlus.Visible = False
 
         If Matiere.Count >= i Then
-            AffichageProduits(CInt(i))
+            AffichageProduits(i)
         Else
             EffaceProduit()
         End If

@@ -7,7 +7,7 @@ Public Class frmConfig
         Dim gen As Boolean = True
         Dim fichier As String = ""
         Try
-            fichier = IO.Directory.GetCurrentDirectory().ToString + "\cfg_CalculFrigo.ini"
+            fichier = IO.Directory.GetCurrentDirectory() + "\cfg_CalculFrigo.ini"
             Lecture_Fichier_Cfg_ini(fichier, gen)
             ' When reading reports failure, the fields keep their designer values instead of Aff.
             If gen = False Then
@@ -28,7 +28,7 @@ Public Class frmConfig
         Dim Verif As Boolean = True
         Dim fichier As String = ""
         Try
-            fichier = IO.Directory.GetCurrentDirectory().ToString + "\cfg_CalculFrigo.ini"
+            fichier = IO.Directory.GetCurrentDirectory() + "\cfg_CalculFrigo.ini"
 
             Lecture(Verif)
             If Verif = False Then
@@ -62,14 +62,14 @@ Public Class frmConfig
         Try
             'Onglet Général
             If RbtnDatadefaut.Checked Then
-                Aff.msgData = IO.Directory.GetCurrentDirectory().ToString + "\Data"
+                Aff.msgData = IO.Directory.GetCurrentDirectory() + "\Data"
                 Aff.i_data = 1
             Else
                 ' An empty custom path blocks saving but the remaining fields are still checked.
                 If LblData.Text = String.Empty Then
                     MessageBox.Show("Erreur lors de la lecture du champ de texte concernant le répertoire des données.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Verif = False
-                ElseIf LblData.Text = IO.Directory.GetCurrentDirectory().ToString + "\Data" Then
+                ElseIf LblData.Text = IO.Directory.GetCurrentDirectory() + "\Data" Then
                     Aff.msgData = LblData.Text
                     Aff.i_data = 1
                 Else
@@ -78,13 +78,13 @@ Public Class frmConfig
                 End If
             End If
             If RbtnResultDefaut.Checked Then
-                Aff.msgResult = IO.Directory.GetCurrentDirectory().ToString + "\Resultat"
+                Aff.msgResult = IO.Directory.GetCurrentDirectory() + "\Resultat"
                 Aff.i_result = 1
             Else
                 If LblResult.Text = String.Empty Then
                     MessageBox.Show("Erreur lors de la lecture du champ de texte concernant le répertoire des données.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Verif = False
-                ElseIf LblResult.Text = IO.Directory.GetCurrentDirectory().ToString + "\Resultat" Then
+                ElseIf LblResult.Text = IO.Directory.GetCurrentDirectory() + "\Resultat" Then
                     Aff.msgResult = LblResult.Text
                     Aff.i_result = 1
                 Else
@@ -314,7 +314,7 @@ Public Class frmConfig
         ' Also fires when Affichage sets Checked, and only when the state actually changes.
         If RbtnResultDefaut.Checked Then
             BtnResultModif.Enabled = False
-            LblResult.Text = IO.Directory.GetCurrentDirectory().ToString + "\Resultat"
+            LblResult.Text = IO.Directory.GetCurrentDirectory() + "\Resultat"
         End If
     End Sub
 
@@ -329,7 +329,7 @@ Public Class frmConfig
     Private Sub RbtnDatadefaut_CheckedChanged(sender As Object, e As EventArgs) Handles RbtnDatadefaut.CheckedChanged
         If RbtnDatadefaut.Checked Then
             BtnDataModif.Enabled = False
-            LblData.Text = IO.Directory.GetCurrentDirectory().ToString + "\Data"
+            LblData.Text = IO.Directory.GetCurrentDirectory() + "\Data"
         End If
     End Sub
 
