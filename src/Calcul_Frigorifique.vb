@@ -33,8 +33,7 @@ Module Calcul_Frigorifique
         Dpmurtot = 0.0
         ' Murs is zero-based, but the loop runs from 1 so the report numbers walls from 1. An
         ' empty list gives a wall total of 0.
-        Dim G1 As Integer = Murs.Count
-        For ib = 1 To G1
+        For ib = 1 To Murs.Count
 
             Mur = Murs(ib - 1)
             With Mur
@@ -203,34 +202,33 @@ Module Calcul_Frigorifique
         'Cas des produits congelables
         '---------------------------------
 
-        Dim pds As ClsProduit
+        Dim Produit As ClsProduit
 
         ' Per-product values are reset at the top of each pass, so only the running totals carry
         ' from one product to the next.
-        Dim G5 As Integer = Matiere.Count
-        For ip = 1 To G5
+        For ip = 1 To Matiere.Count
             Dpavantcong = 0.0
             Dpapreescong = 0.0
             Dpendantcong = 0.0
-            pds = Matiere(ip - 1)
-            rtf.WriteString("Produit n°" & ip.ToString & " - " & pds.Nom & " :")
+            Produit = Matiere(ip - 1)
+            rtf.WriteString("Produit n°" & ip.ToString & " - " & Produit.Nom & " :")
             rtf.NewLine() ' starts a new paragraph 
             ' In a room below 0 °C the product load is split into three parts: cooling down to the
             ' freezing point θpc, the latent heat mpcal × lc, and cooling of the frozen product
             ' from θpc to θint with Cpap.
             If Chbre_Froid.θint < 0.0 Then 'congélation dans le local
                 'temp produit > 0 et T congel > temp local
-                If pds.θp > 0.0 And pds.θpc > Chbre_Froid.θint Then
-                    Dpavantcong = pds.mpcal * pds.Cpav * (pds.θp - pds.θpc)
+                If Produit.θp > 0.0 And Produit.θpc > Chbre_Froid.θint Then
+                    Dpavantcong = Produit.mpcal * Produit.Cpav * (Produit.θp - Produit.θpc)
                     rtf.WriteString("- avant congélation: " & (Dpavantcong).ToString("#,##0.0") & " KJ")
                     rtf.NewLine() ' starts a new paragraph 
-                    Dpendantcong = pds.mpcal * pds.lc
+                    Dpendantcong = Produit.mpcal * Produit.lc
                     rtf.WriteString("- congélation: " & (Dpendantcong).ToString("#,##0.0") & " KJ")
                     rtf.NewLine() ' starts a new paragraph 
                     Dptotrefroidis = Dptotrefroidis + Dpavantcong
                     Dpendantcongtot = Dpendantcongtot + Dpendantcong
-                ElseIf pds.θp > 0.0 And pds.θpc < Chbre_Froid.θint Then
-                    Dpavantcong = pds.mpcal * pds.Cpav * (pds.θp - Chbre_Froid.θint)
+                ElseIf Produit.θp > 0.0 And Produit.θpc < Chbre_Froid.θint Then
+                    Dpavantcong = Produit.mpcal * Produit.Cpav * (Produit.θp - Chbre_Froid.θint)
                     rtf.WriteString("- avant congélation: " & (Dpavantcong).ToString("#,##0.0") & " KJ")
                     rtf.NewLine() ' starts a new paragraph 
                     rtf.WriteString("- congélation: Sans Objet")
@@ -244,8 +242,8 @@ Module Calcul_Frigorifique
                 End If
                 ' Post-freezing cooling depends only on θpc versus θint, so it is counted even
                 ' when the block above wrote Sans Objet.
-                If pds.θpc > Chbre_Froid.θint Then
-                    Dpapreescong = pds.mpcal * pds.Cpap * (pds.θpc - Chbre_Froid.θint)
+                If Produit.θpc > Chbre_Froid.θint Then
+                    Dpapreescong = Produit.mpcal * Produit.Cpap * (Produit.θpc - Chbre_Froid.θint)
                     rtf.WriteString("- après congélation: " & (Dpapreescong).ToString("#,##0.0") & " KJ")
                     rtf.NewLine() ' starts a new paragraph 
                 Else
@@ -260,8 +258,8 @@ Module Calcul_Frigorifique
                 ' Example: 500 kg with Cpav 3.5, going from 20 °C into a 2 °C room, gives 500 ×
                 ' 3.5 × 18 = 31,500 kJ. A product already colder than the room adds nothing rather
                 ' than a negative load.
-                Dpavantcong = pds.mpcal * pds.Cpav * (pds.θp - Chbre_Froid.θint)
-                If pds.θp < Chbre_Froid.θint Then Dpavantcong = 0.0 'On n'a pas de refroidissement
+                Dpavantcong = Produit.mpcal * Produit.Cpav * (Produit.θp - Chbre_Froid.θint)
+                If Produit.θp < Chbre_Froid.θint Then Dpavantcong = 0.0 'On n'a pas de refroidissement
                 rtf.WriteString("Refroidissement des denrées sur 24h: " & (Dpavantcong).ToString("#,##0.0") & " KJ")
                 rtf.NewLine() ' starts a new paragraph 
                 Dptotrefroidis = Dptotrefroidis + Dpavantcong
@@ -294,7 +292,7 @@ Module Calcul_Frigorifique
         rtf.NewLine() ' starts a new paragraph 
         '------------------------------------------------------------------------------
 
-        Dim DptotCalcul, DpConsore As Double
+        Dim DptotCalcul, DpService As Double
         With Chbre_Froid
 
             ' Mode 1 sums the itemized gains and mode 2 adds a service percentage instead. Any
@@ -308,30 +306,30 @@ Module Calcul_Frigorifique
                     rtf.WriteString("Mode de calcul basé sur la notion de service: ")
                     Select Case .Service
                         Case 1
-                            DpConsore = Aff.Service_Faible * Dptotparoi
-                            rtf.WriteString("Service faible (= " & (Aff.Service_Faible * 100).ToString("#") & "%) soit " & (DpConsore).ToString("#,##0.0") & " KJ sur 24h.")
+                            DpService = Aff.Service_Faible * Dptotparoi
+                            rtf.WriteString("Service faible (= " & (Aff.Service_Faible * 100).ToString("#") & "%) soit " & (DpService).ToString("#,##0.0") & " KJ sur 24h.")
                             rtf.NewLine() ' starts a new paragraph 
-                        ' A Service value outside 0 to 3 leaves DpConsore at 0, so nothing is
+                        ' A Service value outside 0 to 3 leaves DpService at 0, so nothing is
                         ' added.
                         Case 0, 2 ' ==> Si 0 n'a pas été défini, on prend la valeur par défaut
-                            DpConsore = Aff.Service_Courant * Dptotparoi
-                            rtf.WriteString("Service courant (= " & (Aff.Service_Courant * 100).ToString("#") & "%) soit " & (DpConsore).ToString("#,##0.0") & " KJ sur 24h.")
+                            DpService = Aff.Service_Courant * Dptotparoi
+                            rtf.WriteString("Service courant (= " & (Aff.Service_Courant * 100).ToString("#") & "%) soit " & (DpService).ToString("#,##0.0") & " KJ sur 24h.")
                             rtf.NewLine() ' starts a new paragraph 
                         Case 3
-                            DpConsore = Aff.Service_Fort * Dptotparoi
-                            rtf.WriteString("Service fort (= " & (Aff.Service_Fort * 100).ToString("#") & "%) soit " & (DpConsore).ToString("#,##0.0") & " KJ sur 24h.")
+                            DpService = Aff.Service_Fort * Dptotparoi
+                            rtf.WriteString("Service fort (= " & (Aff.Service_Fort * 100).ToString("#") & "%) soit " & (DpService).ToString("#,##0.0") & " KJ sur 24h.")
                             rtf.NewLine() ' starts a new paragraph 
                     End Select
-                    DptotCalcul = DptotCalcul + DpConsore
+                    DptotCalcul = DptotCalcul + DpService
 
                 Case Else 'Valeur par defaut si ModeCalculApport 0 c.à.d. n'a pas été défini, on prend la valeur par défaut
                     DptotCalcul = Dptotparoi + Dptotdegivrage + (Dptotrefroidis + Dpapreescongtot + Dpendantcongtot)
 
                     rtf.WriteString("Mode de calcul basé sur la notion de service: ")
-                    DpConsore = Aff.Service_Courant * Dptotparoi
-                    rtf.WriteString("Service courant (= " & (Aff.Service_Courant * 100).ToString("#") & "%) soit " & (DpConsore).ToString("#,##0.0") & " KJ sur 24h.")
+                    DpService = Aff.Service_Courant * Dptotparoi
+                    rtf.WriteString("Service courant (= " & (Aff.Service_Courant * 100).ToString("#") & "%) soit " & (DpService).ToString("#,##0.0") & " KJ sur 24h.")
                     rtf.NewLine() ' starts a new paragraph 
-                    DptotCalcul = DptotCalcul + DpConsore
+                    DptotCalcul = DptotCalcul + DpService
             End Select
 
             rtf.WriteString("Total des déperditions et apports thermiques sur 24h: " & (DptotCalcul).ToString("#,##0.0") & " KJ")
