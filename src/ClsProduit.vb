@@ -1,17 +1,17 @@
 Imports System.Math
 
 ''' <summary>
-''' ClasseClsProduit
+''' Classe représentant un produit stocké.
 ''' </summary>
 Public Class ClsProduit
     Private x_θp As Double
-    'x_CpPlus<0 indique que le produit ne passe pas par la congélation et représente la valeur de la Chaleur 
+    'x_Cpav<0 indique que le produit ne passe pas par la congélation et représente la valeur de la Chaleur 
     'Massique du produit (supérieur à la congélation).
-    Private x_CpPlus As Double
+    Private x_Cpav As Double
     ''' <summary>
     ''' This field is written through Cpap, which rejects negatives in the same way as Cpav.
     ''' </summary>
-    Private x_Cp As Double      '   x_Cp<0 est la valeur de la Chaleur Massique du produit (inférieur à la congélation).
+    Private x_Cpap As Double      '   x_Cpap<0 est la valeur de la Chaleur Massique du produit (inférieur à la congélation).
     Private x_mp As Double
     'x_mp représente la quantité horaire de produit à congeler.pour produit qui ne fait pas ds l''air froid
     Private x_mpcal As Double
@@ -42,33 +42,29 @@ Public Class ClsProduit
             x_θp = value
         End Set
     End Property
-    ''' <summary>
-    ''' Cpav is backed by x_CpPlus and Cpap by x_Cp. Keep this pairing if the fields or properties
-    ''' are renamed.
-    ''' </summary>
     Public Property Cpav() As Double
         Get
-            Return x_CpPlus
+            Return x_Cpav
         End Get
         Set(ByVal value As Double)
             'La valeur de la Chaleur massique du produit doit-être numérique.
             If IsNumeric(value) = False Then Throw New ArgumentException("La valeur de la Chaleur massique du produit n'est pas numérique.")
             'La valeur de la Chaleur massique du produit doit-être positive.
             If value < 0 Then Throw New ArgumentException("La valeur de la Chaleur massique du produit doit être positive.")
-            x_CpPlus = value
+            x_Cpav = value
         End Set
     End Property
 
     Public Property Cpap() As Double
         Get
-            Return x_Cp
+            Return x_Cpap
         End Get
         Set(ByVal value As Double)
             'La valeur de la Chaleur massique du produit doit-être numérique.
             If IsNumeric(value) = False Then Throw New ArgumentException("La valeur de la Chaleur massique du produit n'est pas numérique.")
             'La valeur de la Chaleur massique du produit doit-être positive.
             If value < 0 Then Throw New ArgumentException("La valeur de la Chaleur massique du produit doit être positive.")
-            x_Cp = value
+            x_Cpap = value
         End Set
     End Property
 
