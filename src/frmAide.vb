@@ -1,21 +1,16 @@
-Imports Editeur.FormUtilities
 Imports System.IO
 
 ''' <summary>
-''' Affiche le fichier d'aide de l'onglet 5
+''' Affiche le fichier d'aide choisi par Aff.FichierAide
 ''' </summary>
 Public Class frmAide
 
-    ''' <summary>
-    ''' The name comes from another form, but Handles MyBase.Load wires this method to this form's
-    ''' Load, so it runs each time the form loads.
-    ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAide_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' POUR INVOQUER FICHIER AIDE HTML
-        setupBrowser2()
+        setupBrowser()
     End Sub
 
-    Private Sub setupBrowser2()
+    Private Sub setupBrowser()
         ' This stops a file dropped onto the control from replacing the help page.
         WebBrowser1.AllowWebBrowserDrop = False
         ' This name is kept when General.Aff.FichierAide matches none of the cases below.
