@@ -26,8 +26,8 @@ Partial Public Class frmChFroide
             'Crée la note de calcul en format rtf
             Dim sw As StringWriter = New StringWriter
             Dim writer As New RtfAnsiTextWriter(sw, New Font(FontFamily.GenericSerif, 12, FontStyle.Regular))
-            Dim HtmlStr As String = String.Empty
-            Dim HtmlFileName As String = String.Empty
+            Dim NoteRtf As String = String.Empty
+            Dim NomFichierNote As String = String.Empty
             Entête_Note_de_calcul(writer)
 
             'Corps de la page:résultats
@@ -38,15 +38,15 @@ Partial Public Class frmChFroide
 
 
             'Ecriture du fichier
-            HtmlFileName = "Ndc_ChFroid_" + Mise_en_Forme(Date.Now) + ".rtf"
-            Aff.FileNoteCalcul = Aff.msgResult + "\" + HtmlFileName
+            NomFichierNote = "Ndc_ChFroid_" + Mise_en_Forme(Date.Now) + ".rtf"
+            Aff.FileNoteCalcul = Aff.msgResult + "\" + NomFichierNote
             ' The text is taken from sw only after Generate, so the file receives what the writer
             ' produced. Reading sw earlier would save an incomplete note.
             writer.Generate()
-            HtmlStr = sw.ToString()
+            NoteRtf = sw.ToString()
             ' WriteAllText replaces an existing file of the same name. A missing folder or a write
             ' failure is caught below, and the success message is not shown.
-            System.IO.File.WriteAllText(Aff.FileNoteCalcul, HtmlStr)
+            System.IO.File.WriteAllText(Aff.FileNoteCalcul, NoteRtf)
 
 
             MessageBox.Show("Calcul terminé!" + Environment.NewLine + "Cliquez sur le bouton Editer pour afficher la note de calcul", "Dimensionnement chambre froide", MessageBoxButtons.OK, MessageBoxIcon.Information)
