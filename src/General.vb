@@ -142,7 +142,7 @@ Module General
             .Chantier = "Chambre_Froide_1"                                  ' repertoire de l'affaire, et racine du fichier de sauvegarde de données
             .i_result = 1                                                   ' 1= enregistrer les résultats sous format texte; 0=ne pas enregistrer les résultats
             .i_data = 1                                                     ' 1= enregistrer lea données de l'étude, 0= ne rien enregistrer
-            .Editeur = 1                                                    ' 0=calc, 1=édition de la note de calcul
+            .Editeur = ClsAffaire.EnumEditeur.Editeur_To_Rtf                ' éditeur interne de la note de calcul
 
             .Service_Faible = 0.1                                               'pourcentage destiné aux calulatrice de produit
             .Service_Courant = 0.15
@@ -410,7 +410,6 @@ Module General
     Public Sub Entête_Note_de_calcul(ByRef rtf As To_Rtf.RtfAnsiTextWriter)
         Dim Date_Aujourdhui As DateTime
 
-        Date_Aujourdhui = New DateTime
         Date_Aujourdhui = Date.Now
         rtf.WriteStartGroup()
         rtf.NewParagraph(Align.Center)

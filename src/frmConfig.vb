@@ -4,13 +4,13 @@ Public Class frmConfig
     ''' the process is in at that moment.
     ''' </summary>
     Private Sub frmConfig_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim gen As Boolean = True
+        Dim Verif As Boolean = True
         Dim fichier As String = ""
         Try
             fichier = IO.Directory.GetCurrentDirectory() + "\cfg_CalculFrigo.ini"
-            Lecture_Fichier_Cfg_ini(fichier, gen)
+            Lecture_Fichier_Cfg_ini(fichier, Verif)
             ' When reading reports failure, the fields keep their designer values instead of Aff.
-            If gen = False Then
+            If Verif = False Then
                 Exit Sub
             End If
             Affichage()
@@ -48,7 +48,6 @@ Public Class frmConfig
         If MessageBox.Show("Attention, vous allez modifier vos préférences !!!!" & Environment.NewLine & "Voulez-vous continuer?", "Calcul frigorifique", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1) <> DialogResult.Yes Then
             Exit Sub
         End If
-        Dim verif As Boolean = True
         Variables_generales()
         Affichage()
     End Sub
@@ -104,10 +103,10 @@ Public Class frmConfig
             End If
             ' If neither editor button is checked, Editeur keeps its previous value.
             If RbtnEditeurInterne.Checked Then
-                Aff.Editeur = 1
+                Aff.Editeur = ClsAffaire.EnumEditeur.Editeur_To_Rtf
             End If
             If RbtnWord.Checked Then
-                Aff.Editeur = 2
+                Aff.Editeur = ClsAffaire.EnumEditeur.Word_Microsoft
             End If
 
             With Aff
@@ -222,9 +221,9 @@ Public Class frmConfig
             LblResult.Text = .msgResult
             ' Any value other than 1 or 2 leaves both editor buttons in their previous state.
             Select Case .Editeur
-                Case 1
+                Case ClsAffaire.EnumEditeur.Editeur_To_Rtf
                     RbtnEditeurInterne.Checked = True
-                Case 2
+                Case ClsAffaire.EnumEditeur.Word_Microsoft
                     RbtnWord.Checked = True
             End Select
 
