@@ -325,9 +325,6 @@ Partial Public Class frmChFroide
 
     Private Sub BtnEdit_Click(sender As Object, e As EventArgs) Handles BtnEdit.Click
         Try
-            Dim Aff As ClsAffaire
-            Aff = General.Aff
-
             ' The editor choice comes from the configuration. A value other than these two cases
             ' does nothing.
             Select Case Aff.Editeur
@@ -337,7 +334,6 @@ Partial Public Class frmChFroide
                 Case ClsAffaire.EnumEditeur.Word_Microsoft
                     'Lancement du programme par défaut associé au fichier 
                     Dim myApp As ProcessStartInfo
-                    Dim CurDir As String = My.Application.Info.DirectoryPath
                     myApp = New ProcessStartInfo("word.exe")
                     myApp.WindowStyle = ProcessWindowStyle.Normal
                     myApp.Arguments = Aff.FileNoteCalcul
@@ -345,7 +341,6 @@ Partial Public Class frmChFroide
                     Process.Start(myApp.Arguments)
 
             End Select
-            Aff = Nothing
 
         Catch ex As Exception
             Dim msgEx As String

@@ -35,8 +35,6 @@ Public Class frmResistanceThermique
 
     End Sub
     Private Sub Affichage_resultat(Uv As Double, Unonv As Double)
-        Dim Verif As Boolean = True
-
         lblParoi.Visible = True
         lblVentile.Visible = True
         lblNonVentile.Visible = True
@@ -71,13 +69,10 @@ Public Class frmResistanceThermique
                 Else
                     ' For a floor with Sol.Dallage set, only the non-ventilated result stays
                     ' visible.
-                    If presence = Verif Then
-                        LblU1.Visible = False
-                        lblUventil.Visible = False
-                        Lblunite1.Visible = False
-                        lblVentile.Visible = False
-                    End If
-
+                    LblU1.Visible = False
+                    lblUventil.Visible = False
+                    Lblunite1.Visible = False
+                    lblVentile.Visible = False
                 End If
                 lblVentile.Text = "Face externe ventilée type passage ouvert/ local ouvert"
                 lblNonVentile.Text = "Face externe non ventilée type vide sanitaire non ou peu ventilé/ dallage"
@@ -151,7 +146,6 @@ Public Class frmResistanceThermique
         i = CInt(LblnbCouche.Text)
         Lecture(i, Verif)
         If Verif = False Then Exit Sub
-        LblnbCouche.Text = i.ToString
         i = i - 1
         If i < 0 Then i = 1
         LblnbCouche.Text = i.ToString
